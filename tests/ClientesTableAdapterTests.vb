@@ -1,7 +1,3 @@
-Imports DALWindowsNet
-Imports DALWindowsNet.CadastroTableAdapters
-Imports Xunit
-
 Public Class ClientesTableAdapterTests
 
     Public Sub New()

@@ -1,7 +1,3 @@
-Imports System.IO
-Imports DALWindowsNet
-Imports Xunit
-
 Public Class DataSetTests
 
     <Fact>

@@ -1,7 +1,3 @@
-Imports System.Configuration
-Imports Npgsql
-Imports Xunit
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>

@@ -1,8 +1,3 @@
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports DALWindowsNet
-Imports Xunit
-
 ''' <summary>
 ''' The window jobs, through the DAL form as the program opens it and the Form2 that its
 ''' "Incluir Clientes" button opens.
