@@ -11,7 +11,7 @@ Partial Public Class DAL
     Dim clientesAdapter As New ClientesTableAdapter()
     Dim clientes As Cadastro.ClientesDataTable
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' The list is not cleared first, so each click appends another full copy of the rows.
+        lstClientes.Items.Clear()
         clientes = clientesAdapter.GetClientes()
         For Each cliente As Cadastro.ClientesRow In clientes
             ' Tab characters separate code, name, address and income within one list line.
