@@ -1,5 +1,5 @@
 -- The Cadastro database of DALWindowsNet on PostgreSQL, which stands in for SQL Server Express.
--- Run it as the superuser: su postgres -c psql < 002_DALWindowsNet/src/Cadastro.sql
+-- Run it as the superuser: su postgres -c psql < DALWindowsNet/Cadastro.sql
 CREATE ROLE dalwindowsnet LOGIN PASSWORD 'dalwindowsnet';
 CREATE DATABASE cadastro OWNER dalwindowsnet;
 \connect cadastro
