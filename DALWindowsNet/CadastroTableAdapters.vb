@@ -113,8 +113,7 @@ Namespace CadastroTableAdapters
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            Return returnValue
+            Return Me.Adapter.Fill(dataTable)
         End Function
 
         Public Overloads Overridable Function GetClientes() As Cadastro.ClientesDataTable
@@ -126,7 +125,7 @@ Namespace CadastroTableAdapters
 
         Public Overloads Overridable Function GetClientesByCodigo(ByVal Codigo As Integer) As Cadastro.ClientesDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(Codigo,Integer)
+            Me.Adapter.SelectCommand.Parameters(0).Value = Codigo
             Dim dataTable As Cadastro.ClientesDataTable = New Cadastro.ClientesDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable

@@ -15,7 +15,7 @@ Partial Public Class DAL
         clientes = clientesAdapter.GetClientes()
         For Each cliente As Cadastro.ClientesRow In clientes
             ' Tab characters separate code, name, address and income within one list line.
-            lstClientes.Items.Add(cliente.Codigo & Chr(9) & cliente.Nome & Chr(9) & cliente.Endereco & Chr(9) & cliente.Renda)
+            lstClientes.Items.Add(cliente.Codigo & vbTab & cliente.Nome & vbTab & cliente.Endereco & vbTab & cliente.Renda)
         Next
     End Sub
  

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The window jobs, through the DAL form as the program opens it and the Form2 that its
+''' What the windows do, through the DAL form as the program opens it and the Form2 that its
 ''' "Incluir Clientes" button opens.
 ''' </summary>
 Public Class FormTests
